@@ -1,0 +1,7 @@
+Public Class About
+
+    Private Sub About_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lbltitle.Text = My.Application.Info.Title
+        lblversion.Text = "Version " & My.Application.Info.Version.ToString()
+    End Sub
+End Class
