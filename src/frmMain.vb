@@ -163,6 +163,27 @@ Public Class frmMain
         tbwz04.Text = "CANH BAO: NGO VAO 04"
         tbwz05.Text = "CANH BAO: NGO VAO 05"
         tbwz06.Text = "CANH BAO: NGO VAO 06"
+        ' The port goes in as the argument: default form instances are per thread.
+        BackgroundWorker1.RunWorkerAsync(frmstartup.SerialPort1)
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim port As System.IO.Ports.SerialPort = e.Argument
+        Try
+            Do
+                SetText(port.ReadLine())
+            Loop
+        Catch ex As Exception When Not port.IsOpen
+            ' The port was closed as the program ends.
+        End Try
+    End Sub
+
+    Private Sub SetText(ByVal [text] As String)
+        If Label1.InvokeRequired Then
+            Label1.Invoke(New SetTextCallback(AddressOf SetText), New Object() {[text]})
+        Else
+            Label1.Text = [text]
+        End If
     End Sub
 
     Private Sub cb09_CheckedChanged(sender As Object, e As EventArgs) Handles cb09.CheckedChanged
