@@ -11,16 +11,17 @@ Friend NotInheritable Class Cable
 
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly socat As Process
+    Private ReadOnly boardPath As String = Path.Combine(folder, "board")
     Friend ReadOnly ProgramEnd As String = Path.Combine(folder, "program")
     Friend ReadOnly BoardEnd As SerialPort
 
     Friend Sub New()
         Directory.CreateDirectory(folder)
-        socat = Process.Start("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", ProgramEnd, Path.Combine(folder, "board")))
-        Do Until File.Exists(ProgramEnd) AndAlso File.Exists(Path.Combine(folder, "board"))
+        socat = Process.Start("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", ProgramEnd, boardPath))
+        Do Until File.Exists(ProgramEnd) AndAlso File.Exists(boardPath)
             Thread.Sleep(50)
         Loop
-        BoardEnd = New SerialPort(Path.Combine(folder, "board")) With {.ReadTimeout = 5000}
+        BoardEnd = New SerialPort(boardPath) With {.ReadTimeout = 5000}
         BoardEnd.Open()
     End Sub
 
