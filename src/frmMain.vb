@@ -38,8 +38,11 @@ Public Class frmMain
         wz05 = tbwz05.Text.PadRight(30, ControlChars.NullChar)
         wz06 = tbwz06.Text.PadRight(30, ControlChars.NullChar)
 
-        ' Flags are ORed into fields that are only cleared after sending. The reset at the end
-        ' must stay after the writes, or bits from an earlier upload carry over.
+        ' Flags are ORed into fields. They are cleared here, before the writes, so that bits from an
+        ' earlier upload do not carry over, even when one of its writes failed.
+        common = 0
+        zonetype = 0
+        sms = 0
         If cb08.Checked = True Then common = common Or &H1
         If cb09.Checked = True Then common = common Or &H4
         If cb10.Checked = True Then common = common Or &H2
@@ -129,9 +132,6 @@ Public Class frmMain
         Thread.Sleep(2000)
         prb.Increment(20)
         frmstartup.SerialPort1.WriteLine("$" & pass & Chr(delaytime))
-        common = 0
-        zonetype = 0
-        sms = 0
     End Sub
 
     Private Sub Label1_TextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged

@@ -13,7 +13,7 @@ Public Class DownloadTests
     End Function
 
     <Fact>
-    Public Sub DownloadSendsTheFiveFramesAndClearsItsFlagsAfterwards()
+    Public Sub DownloadSendsTheFiveFramesAndCarriesNoFlagsOver()
         Using cable As New Cable()
             Ui.Run(Sub()
                        Connect(cable)
@@ -32,6 +32,11 @@ Public Class DownloadTests
                        Assert.Equal("~" & Chr(0) & Chr(&HB) & Chr(&H3B) & Chr(&H20) & Chr(5) & phones & vbLf & Rest(7), cable.Receive(255))
                        Assert.Equal(100, main.prb.Value)
 
+                       ' A Download whose writing fails leaves no flags behind for the next one.
+                       Dim port = Forms.frmstartup.SerialPort1
+                       port.Close()
+                       Assert.Throws(Of InvalidOperationException)(Sub() main.btndownload.PerformClick())
+                       port.Open()
                        main.cb08.Checked = False
                        main.cb01.Checked = False
                        main.cb10.Checked = False
