@@ -66,7 +66,7 @@ Partial Class frmMain
         Me.cb06 = New System.Windows.Forms.CheckBox()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
-        Me.btnexport = New System.Windows.Forms.Button()
+        Me.btnabout = New System.Windows.Forms.Button()
         Me.cmbtime = New System.Windows.Forms.ComboBox()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.Label22 = New System.Windows.Forms.Label()
@@ -522,14 +522,14 @@ Partial Class frmMain
         Me.Label20.TabIndex = 5
         Me.Label20.Text = "Phút"
         '
-        'btnexport
+        'btnabout
         '
-        Me.btnexport.Location = New System.Drawing.Point(105, 389)
-        Me.btnexport.Name = "btnexport"
-        Me.btnexport.Size = New System.Drawing.Size(64, 20)
-        Me.btnexport.TabIndex = 8
-        Me.btnexport.Text = "Giới thiệu"
-        Me.btnexport.UseVisualStyleBackColor = True
+        Me.btnabout.Location = New System.Drawing.Point(105, 389)
+        Me.btnabout.Name = "btnabout"
+        Me.btnabout.Size = New System.Drawing.Size(64, 20)
+        Me.btnabout.TabIndex = 8
+        Me.btnabout.Text = "Giới thiệu"
+        Me.btnabout.UseVisualStyleBackColor = True
         '
         'cmbtime
         '
@@ -721,7 +721,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.btnexport)
+        Me.Controls.Add(Me.btnabout)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.btndownload)
         Me.Controls.Add(Me.GroupBox3)
@@ -772,7 +772,7 @@ Partial Class frmMain
     Friend WithEvents cb06 As System.Windows.Forms.CheckBox
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents btnexport As System.Windows.Forms.Button
+    Friend WithEvents btnabout As System.Windows.Forms.Button
     Friend WithEvents cmbtime As System.Windows.Forms.ComboBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents cmbwz01 As System.Windows.Forms.ComboBox

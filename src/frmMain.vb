@@ -18,7 +18,7 @@ Public Class frmMain
         frmstartup.Close()
     End Sub
 
-    Private Sub btndownload_Click_1(sender As Object, e As EventArgs) Handles btndownload.Click
+    Private Sub btndownload_Click(sender As Object, e As EventArgs) Handles btndownload.Click
         prb.Value = 0
         ' Setting "..." means a later "done" counts as a text change and raises the message again.
         Label1.Text = "..."
@@ -140,7 +140,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnexport_Click(sender As Object, e As EventArgs) Handles btnexport.Click
+    Private Sub btnabout_Click(sender As Object, e As EventArgs) Handles btnabout.Click
         About.ShowDialog()
     End Sub
 

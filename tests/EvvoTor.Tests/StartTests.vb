@@ -40,7 +40,7 @@ Public Class StartTests
             Ui.Run(Sub()
                        Connect(cable)
                        Using dialogs As New Dialogs()
-                           Forms.frmMain.btnexport.PerformClick()
+                           Forms.frmMain.btnabout.PerformClick()
                            Assert.Equal({"Giới thiệu"}, dialogs.Texts)
                        End Using
                        Dim info = Global.EvvoTor.My.MyProject.Application.Info
